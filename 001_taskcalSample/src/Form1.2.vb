@@ -1,0 +1,6 @@
+Imports System
+Imports System.Windows.Forms
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+End Class
