@@ -251,7 +251,7 @@ Partial Public Class Form1
         Me.AxTaskCal1.Enabled = True
         Me.AxTaskCal1.Location = New System.Drawing.Point(16, 0)
         Me.AxTaskCal1.Name = "AxTaskCal1"
-        Me.AxTaskCal1.OcxState = CType(resources.GetObject("AxTaskCal1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxTaskCal1.OcxState = CType(resources.GetObject("AxTaskCal1.OcxState"), AxTaskCalCC.AxTaskCal.State)
         Me.AxTaskCal1.Size = New System.Drawing.Size(256, 168)
         Me.AxTaskCal1.TabIndex = 3
         '

@@ -255,9 +255,9 @@ Partial Public Class Form1
         ' Indexes run from 0 to count minus 1. A count of 3 reads items 0, 1 and 2, and a count of
         ' 0 skips the loop and leaves only the header lines.
         For i = 0 To AxTaskCal1.CurHolyDaysCount - 1
-            pHoly = AxTaskCal1.CurHolyDays(i).HolyDay
-            pTag = AxTaskCal1.CurHolyDays(i).HolyDayTag
-            pFuri = AxTaskCal1.CurHolyDays(i).Furikae
+            pHoly = AxTaskCal1.get_CurHolyDays(i).HolyDay
+            pTag = AxTaskCal1.get_CurHolyDays(i).HolyDayTag
+            pFuri = AxTaskCal1.get_CurHolyDays(i).Furikae
             ' CStr formats the date in the current culture. A tag of Nothing joins as an empty
             ' string, and the Furikae flag prints as True or False.
             lstResult.Items.Add(CStr(pHoly) & " ( " & pTag & " ) " & pFuri)
@@ -323,9 +323,9 @@ Partial Public Class Form1
         ' This uses the same zero-based range as the current-month list. It reads the year results
         ' from the last GetYearHolyDays call.
         For i = 0 To AxTaskCal1.YearHolyDaysCount - 1
-            pHoly = AxTaskCal1.YearHolyDays(i).HolyDay
-            pTag = AxTaskCal1.YearHolyDays(i).HolyDayTag
-            pFuri = AxTaskCal1.YearHolyDays(i).Furikae
+            pHoly = AxTaskCal1.get_YearHolyDays(i).HolyDay
+            pTag = AxTaskCal1.get_YearHolyDays(i).HolyDayTag
+            pFuri = AxTaskCal1.get_YearHolyDays(i).Furikae
             lstResult.Items.Add(CStr(pHoly) & " ( " & pTag & " ) " & pFuri)
         Next
     End Sub
@@ -356,8 +356,8 @@ Partial Public Class Form1
         lstResult.Items.Add("--- CurUserDays.UserDate , CurUserDays.UserDateTag  ﾌﾟﾛﾊﾟﾃｨ ---")
         lstResult.Items.Add("")
         For i = 0 To AxTaskCal1.CurUserDaysCount - 1
-            pUserDate = AxTaskCal1.CurUserDays(i).UserDate
-            pUserTag = AxTaskCal1.CurUserDays(i).UserDateTag
+            pUserDate = AxTaskCal1.get_CurUserDays(i).UserDate
+            pUserTag = AxTaskCal1.get_CurUserDays(i).UserDateTag
             lstResult.Items.Add(CStr(pUserDate) & " ( " & pUserTag & " ) ")
         Next
 
@@ -415,8 +415,8 @@ Partial Public Class Form1
         lstResult.Items.Add("")
         ' If the count is 0, only the header lines remain in the list.
         For i = 0 To AxTaskCal1.YearUserDaysCount - 1
-            pUserDate = AxTaskCal1.YearUserDays(i).UserDate
-            pUserTag = AxTaskCal1.YearUserDays(i).UserDateTag
+            pUserDate = AxTaskCal1.get_YearUserDays(i).UserDate
+            pUserTag = AxTaskCal1.get_YearUserDays(i).UserDateTag
             lstResult.Items.Add(CStr(pUserDate) & " ( " & pUserTag & " ) ")
         Next
 
@@ -499,7 +499,7 @@ Partial Public Class Form1
             lstResult.Items.Clear()
             lstResult.Items.Add("-------------- DisableExistsﾌﾟﾛﾊﾟﾃｨ --------------")
             Try
-                bbb = AxTaskCal1.DisableExists(iDate)
+                bbb = AxTaskCal1.get_DisableExists(iDate)
             Catch ex As Exception
                 If (AxTaskCal1.CalError.Num <> 0) Then
                     MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)

@@ -31,7 +31,7 @@ Partial Public Class Form1
 		' When DisableDaysCount is 0 the range is 0 To -1, so the loop body never runs and only
 		' the header lines are shown.
 		For i = 0 To AxTaskCal1.DisableDaysCount - 1
-			ds = AxTaskCal1.DisableDays(i)
+			ds = AxTaskCal1.get_DisableDays(i)
 			d = ds.DisableDate
 			' Dates are shown in a fixed yyyy/MM/dd form regardless of the current culture.
 			lstResult.Items.Add(Format(d, "yyyy/MM/dd"))
@@ -58,7 +58,7 @@ Partial Public Class Form1
 
 		' When OnDaysCount is 0 the loop body does not run, and only the header lines are listed.
 		For i = 0 To AxTaskCal1.OnDaysCount - 1
-			os = AxTaskCal1.OnDays(i)
+			os = AxTaskCal1.get_OnDays(i)
 			d = os.OnDate
 			lstResult.Items.Add(Format(d, "yyyy/MM/dd"))
 		Next
@@ -140,7 +140,7 @@ Partial Public Class Form1
 			lstResult.Items.Add("-------------- OnExistsﾌﾟﾛﾊﾟﾃｨ --------------")
 			Try
 				' Catch ex reuses the local declared above instead of declaring a new one.
-				retVal = AxTaskCal1.OnExists(CDate(ret2))
+				retVal = AxTaskCal1.get_OnExists(CDate(ret2))
 			Catch ex
 				If AxTaskCal1.CalError.Num <> 0 Then
 					MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -290,14 +290,14 @@ Partial Public Class Form1
                 ' Each of these eight lines reads PageInfo again with the same page number, so the
                 ' control is queried once per field. The CShort conversion is inside the Try, so
                 ' an out-of-range number ends up in the Catch.
-                nPage = AxTaskCal1.PageInfo(CShort(ret8)).Page
-                nYear = AxTaskCal1.PageInfo(CShort(ret8)).Year
-                nMonth = AxTaskCal1.PageInfo(CShort(ret8)).Month
-                mLastDate = AxTaskCal1.PageInfo(CShort(ret8)).MLastDate
-                nCount = AxTaskCal1.PageInfo(CShort(ret8)).DateCount
-                bFirst = AxTaskCal1.PageInfo(CShort(ret8)).FirstPage
-                bLast = AxTaskCal1.PageInfo(CShort(ret8)).LastPage
-                isUru = AxTaskCal1.PageInfo(CShort(ret8)).UruDoshi
+                nPage = AxTaskCal1.get_PageInfo(CShort(ret8)).Page
+                nYear = AxTaskCal1.get_PageInfo(CShort(ret8)).Year
+                nMonth = AxTaskCal1.get_PageInfo(CShort(ret8)).Month
+                mLastDate = AxTaskCal1.get_PageInfo(CShort(ret8)).MLastDate
+                nCount = AxTaskCal1.get_PageInfo(CShort(ret8)).DateCount
+                bFirst = AxTaskCal1.get_PageInfo(CShort(ret8)).FirstPage
+                bLast = AxTaskCal1.get_PageInfo(CShort(ret8)).LastPage
+                isUru = AxTaskCal1.get_PageInfo(CShort(ret8)).UruDoshi
             Catch ex
                 If AxTaskCal1.CalError.Num <> 0 Then
                     MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -341,7 +341,7 @@ Partial Public Class Form1
             Try
                 ' CShort is inside the Try, so a year or month that does not fit in a Short is
                 ' reported through the Catch.
-                retVal = AxTaskCal1.ymPage(CShort(ryear), CShort(rmonth))
+                retVal = AxTaskCal1.get_ymPage(CShort(ryear), CShort(rmonth))
             Catch ex As Exception
                 If AxTaskCal1.CalError.Num <> 0 Then
                     MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)

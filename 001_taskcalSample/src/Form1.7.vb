@@ -206,7 +206,7 @@ Partial Public Class Form1
 		' Only this first DateInfo read is guarded. Each line below calls DateInfo again for the
 		' same date and relies on this call having succeeded.
 		Try
-			dtmInfoDate = AxTaskCal1.DateInfo(vntDate).InfoDate
+			dtmInfoDate = AxTaskCal1.get_DateInfo(vntDate).InfoDate
 		Catch excpt As Exception
 			If AxTaskCal1.CalError.Num = 0 Then
 				MsgBox(excpt.Message)
@@ -216,19 +216,19 @@ Partial Public Class Form1
 			Exit Sub
 		End Try
 		
-		vntTag = AxTaskCal1.DateInfo(vntDate).Tag
-		blnOnDate = AxTaskCal1.DateInfo(vntDate).blnOnDate
-		blnHolyDay = AxTaskCal1.DateInfo(vntDate).blnHolyDay
+		vntTag = AxTaskCal1.get_DateInfo(vntDate).Tag
+		blnOnDate = AxTaskCal1.get_DateInfo(vntDate).blnOnDate
+		blnHolyDay = AxTaskCal1.get_DateInfo(vntDate).blnHolyDay
 		
-		vntTagHolyDay = AxTaskCal1.DateInfo(vntDate).TagHolyDay
-		blnFurikae = AxTaskCal1.DateInfo(vntDate).blnFurikae
-		blnUserDate = AxTaskCal1.DateInfo(vntDate).blnUserDate
+		vntTagHolyDay = AxTaskCal1.get_DateInfo(vntDate).TagHolyDay
+		blnFurikae = AxTaskCal1.get_DateInfo(vntDate).blnFurikae
+		blnUserDate = AxTaskCal1.get_DateInfo(vntDate).blnUserDate
 		
-		vntTagUserDate = AxTaskCal1.DateInfo(vntDate).TagUserDate
-		blnDisableDate = AxTaskCal1.DateInfo(vntDate).blnDisableDate
+		vntTagUserDate = AxTaskCal1.get_DateInfo(vntDate).TagUserDate
+		blnDisableDate = AxTaskCal1.get_DateInfo(vntDate).blnDisableDate
 		
-		intRokuyou = AxTaskCal1.DateInfo(vntDate).intRokuyou
-		vntRokuyouName = AxTaskCal1.DateInfo(vntDate).RokuyouName
+		intRokuyou = AxTaskCal1.get_DateInfo(vntDate).intRokuyou
+		vntRokuyouName = AxTaskCal1.get_DateInfo(vntDate).RokuyouName
 		
 		lstResult.Items.Add("InfoDateDate ：" & dtmInfoDate)
 		lstResult.Items.Add("Tag ：" & vntTag)

@@ -13,7 +13,7 @@ namespace AxTaskCalCC {
         /// Stays null until AttachInterfaces succeeds. Every member checks it first and throws
         /// InvalidActiveXStateException rather than calling into a control that is not there.
         /// </summary>
-        private TaskCalCC._TaskCal ocx;
+        private TaskCalCC.TaskCal___v0 ocx;
         
         private AxTaskCalEventMulticaster eventMulticaster;
         
@@ -959,7 +959,7 @@ namespace AxTaskCalCC {
             // GetMethod looks the method up by name only. If the interface ever gained a second
             // method named CalExport, this lookup would throw an AmbiguousMatchException instead
             // of choosing one.
-            System.Reflection.MethodInfo method = typeof(TaskCalCC._TaskCal).GetMethod("CalExport");
+            System.Reflection.MethodInfo method = typeof(TaskCalCC.TaskCal___v0).GetMethod("CalExport");
             // Reflection is used here rather than a direct call so that Missing.Value can be
             // passed for the last argument, letting the control apply its own default for it. The
             // overwrite flag is always passed as false by this overload.
@@ -1093,7 +1093,7 @@ namespace AxTaskCalCC {
                     p_Date,
                     System.Reflection.Missing.Value};
             object[] varArgs = paramsArray;
-            System.Reflection.MethodInfo method = typeof(TaskCalCC._TaskCal).GetMethod("AddOnDate");
+            System.Reflection.MethodInfo method = typeof(TaskCalCC.TaskCal___v0).GetMethod("AddOnDate");
             // Missing.Value in the second slot leaves the color argument unsupplied, so the
             // control applies its own default for that date. This is unlike the two-argument
             // overload, which always passes the caller's object.
@@ -1156,7 +1156,7 @@ namespace AxTaskCalCC {
             object[] varArgs = paramsArray;
             // The method is looked up by name alone, like CalExport and AddOnDate. A second
             // overload on the interface with the same name would make this lookup ambiguous.
-            System.Reflection.MethodInfo method = typeof(TaskCalCC._TaskCal).GetMethod("RestrictPage");
+            System.Reflection.MethodInfo method = typeof(TaskCalCC.TaskCal___v0).GetMethod("RestrictPage");
             // Both initial year and initial month are passed as Missing.Value, so the control
             // decides which page is shown first within the restricted range.
             method.Invoke(this.ocx, varArgs);
@@ -1291,7 +1291,7 @@ namespace AxTaskCalCC {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("get_OnDays", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.get_OnDays(index);
+            return this.ocx[index];
         }
 
         /// <summary>
@@ -1323,13 +1323,13 @@ namespace AxTaskCalCC {
         }
         
         /// <summary>
-        /// AttachInterfaces is the only place where ocx is assigned. If the cast to _TaskCal fails,
+        /// AttachInterfaces is the only place where ocx is assigned. If the cast to TaskCal___v0 fails,
         /// the exception is swallowed and ocx stays null, so every property and method in this
         /// class then throws InvalidActiveXStateException.
         /// </summary>
         protected override void AttachInterfaces() {
             try {
-                this.ocx = ((TaskCalCC._TaskCal)(this.GetOcx()));
+                this.ocx = ((TaskCalCC.TaskCal___v0)(this.GetOcx()));
             }
             catch (System.Exception ) {
             }

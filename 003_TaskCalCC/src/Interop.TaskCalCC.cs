@@ -11,6 +11,8 @@ namespace TaskCalCC
 	[ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FControl), Guid("48C31464-9057-40B3-A641-83D3E25D0C9E"), ComSourceInterfaces("TaskCalCC.__TaskCal\0\0")]
 	public class TaskCalClass : _TaskCal, TaskCal, __TaskCal_Event
 	{
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void _VtblGap7_482();
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(1745027240)][return: MarshalAs(UnmanagedType.Interface)]
 		public virtual extern TypeDateInfo get_DateInfo([In] DateTime P_Date);
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(1745027239)][return: MarshalAs(UnmanagedType.Interface)]
@@ -91,6 +93,12 @@ namespace TaskCalCC
 		public virtual extern void ReSetDBColor([In] DateTime P_Date);
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(1610809608)]
 		public virtual extern void ReSetAllDBColor();
+		public virtual extern event __TaskCal_AfterCalMoveEventHandler AfterCalMove;
+		public virtual extern event __TaskCal_BeforeCalMoveEventHandler BeforeCalMove;
+		public virtual extern event __TaskCal_AfterOffDateEventHandler AfterOffDate;
+		public virtual extern event __TaskCal_BeforeOffDateEventHandler BeforeOffDate;
+		public virtual extern event __TaskCal_AfterOnDateEventHandler AfterOnDate;
+		public virtual extern event __TaskCal_BeforeOnDateEventHandler BeforeOnDate;
 	}
 }
 namespace TaskCalCC

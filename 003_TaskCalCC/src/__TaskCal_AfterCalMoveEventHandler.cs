@@ -7,6 +7,5 @@ namespace TaskCalCC
     /// from before and after.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(16)]
     public delegate void __TaskCal_AfterCalMoveEventHandler([In] short BfPage, [In] short BfYear, [In] short BfMonth, [In] short AfPage, [In] short AfYear, [In] short AfMonth);
 }

@@ -7,6 +7,5 @@ namespace TaskCalCC
     /// the control.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(16)]
     public delegate void __TaskCal_BeforeCalMoveEventHandler([In] short BfPage, [In] short BfYear, [In] short BfMonth, [In] short AfPage, [In] short AfYear, [In] short AfMonth, [In][Out] ref bool Cancel);
 }
