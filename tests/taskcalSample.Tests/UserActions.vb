@@ -1,0 +1,81 @@
+Imports System.Linq
+Imports System.Reflection
+Imports taskcalSample
+
+''' <summary>
+''' Does what a user does on Form1: clicks a button, answers the input boxes its handler opens and
+''' closes its message boxes, clicks and points at the calendar control hosted in AxTaskCal1.
+''' </summary>
+Friend Module UserActions
+
+    ''' <summary>Clicks the button, so that its Click handler runs.</summary>
+    Sub Click(button As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the button and answers each input box its handler opens with the next answer and OK,
+    ''' closing each message box; returns the input boxes' prompts.
+    ''' </summary>
+    Function ClickAnswering(button As Control, ParamArray answers As String()) As List(Of String)
+        Dim pending As New Queue(Of String)(answers)
+        Dim prompts As New List(Of String)
+        Using timer As New Timer() With {.Interval = 20}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(o) Not TypeOf o Is Form1 AndAlso o.Visible).ToList()
+                        Dim box = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
+                        If box Is Nothing Then
+                            dialog.Close()
+                        Else
+                            prompts.Add(dialog.Controls.OfType(Of Label)().First().Text)
+                            box.Text = pending.Dequeue()
+                            CType(dialog.AcceptButton, Button).PerformClick()
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            Click(button)
+        End Using
+        Return prompts
+    End Function
+
+    ''' <summary>The calendar control that AxTaskCal1 hosts.</summary>
+    Function Hosted(form As Form1) As Control
+        Return CType(form.AxTaskCal1.GetOcx(), Control)
+    End Function
+
+    ''' <summary>Presses the left mouse button on the cell of a date of the page on show.</summary>
+    Sub PressDate(form As Form1, day As Date)
+        Dim control = Hosted(form)
+        Dim cell As Rectangle = CallByName(control, "CellBounds", CallType.Method, day)
+        Mouse(control, "OnMouseDown", cell)
+    End Sub
+
+    ''' <summary>Rests the mouse on the cell of a date of the page on show.</summary>
+    Sub PointAtDate(form As Form1, day As Date)
+        Dim control = Hosted(form)
+        Dim cell As Rectangle = CallByName(control, "CellBounds", CallType.Method, day)
+        Mouse(control, "OnMouseMove", cell)
+    End Sub
+
+    Private Sub Mouse(control As Control, handler As String, cell As Rectangle)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
+    End Sub
+
+    ''' <summary>The colour drawn at a point of the hosted control.</summary>
+    Function DrawnColor(form As Form1, point As Point) As Color
+        Dim control = Hosted(form)
+        Using picture As New Bitmap(control.Width, control.Height)
+            control.DrawToBitmap(picture, New Rectangle(0, 0, control.Width, control.Height))
+            Return picture.GetPixel(point.X, point.Y)
+        End Using
+    End Function
+
+    ''' <summary>The last line of the result list.</summary>
+    Function LastResult(form As Form1) As String
+        Return CStr(form.lstResult.Items(form.lstResult.Items.Count - 1))
+    End Function
+
+End Module
