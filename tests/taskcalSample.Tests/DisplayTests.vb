@@ -38,11 +38,13 @@ Public Class DisplayTests
     ''' <summary>The pixels of the weekday heading row, as one string.</summary>
     Private Shared Function DrawnText(f As Form1) As String
         Dim row As New Text.StringBuilder()
-        For x = 0 To Hosted(f).ClientSize.Width - 1 Step 2
-            For y = 25 To 40 Step 2
-                row.Append(DrawnColor(f, New Point(x, y)).ToArgb())
+        Using picture = Drawn(f)
+            For x = 0 To Hosted(f).ClientSize.Width - 1
+                For y = 25 To 40
+                    row.Append(picture.GetPixel(x, y).ToArgb())
+                Next
             Next
-        Next
+        End Using
         Return row.ToString()
     End Function
 
@@ -69,9 +71,9 @@ Public Class DisplayTests
             f.AxTaskCal1.BColorOnDate = Color.Blue
             f.AxTaskCal1.BColorControl = Color.Red
             f.AxTaskCal1.AddOnDate(New Date(Today.Year, Today.Month, 2))
-            Assert.Equal(Color.Yellow.ToArgb(), DrawnColor(f, Inside(f, New Date(Today.Year, Today.Month, 1))).ToArgb())
-            Assert.Equal(Color.Blue.ToArgb(), DrawnColor(f, Inside(f, New Date(Today.Year, Today.Month, 2))).ToArgb())
-            Assert.Equal(Color.Lime.ToArgb(), DrawnColor(f, New Point(3, 24 + 3)).ToArgb())
+            Assert.Equal(Color.Yellow.ToArgb(), PixelAt(f, Inside(f, New Date(Today.Year, Today.Month, 1))))
+            Assert.Equal(Color.Blue.ToArgb(), PixelAt(f, Inside(f, New Date(Today.Year, Today.Month, 2))))
+            Assert.Equal(Color.Lime.ToArgb(), PixelAt(f, New Point(3, 24 + 3)))
             Assert.Equal(Color.Red.ToArgb(), Hosted(f).BackColor.ToArgb())
             Assert.Equal(Color.Yellow.ToArgb(), f.AxTaskCal1.BColorCell.ToArgb())
         End Using

@@ -64,12 +64,18 @@ Friend Module UserActions
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
     End Sub
 
-    ''' <summary>The colour drawn at a point of the hosted control.</summary>
-    Function DrawnColor(form As Form1, point As Point) As Color
+    ''' <summary>What the hosted control draws.</summary>
+    Function Drawn(form As Form1) As Bitmap
         Dim control = Hosted(form)
-        Using picture As New Bitmap(control.Width, control.Height)
-            control.DrawToBitmap(picture, New Rectangle(0, 0, control.Width, control.Height))
-            Return picture.GetPixel(point.X, point.Y)
+        Dim picture As New Bitmap(control.Width, control.Height)
+        control.DrawToBitmap(picture, New Rectangle(0, 0, control.Width, control.Height))
+        Return picture
+    End Function
+
+    ''' <summary>The colour, as ARGB, that the hosted control draws at a point.</summary>
+    Function PixelAt(form As Form1, point As Point) As Integer
+        Using picture = Drawn(form)
+            Return picture.GetPixel(point.X, point.Y).ToArgb()
         End Using
     End Function
 
