@@ -79,11 +79,6 @@ Public Class DisplayTests
         End Using
     End Sub
 
-    Private Shared Function Inside(f As Form1, day As Date) As Point
-        Dim cell As Rectangle = CallByName(Hosted(f), "CellBounds", CallType.Method, day)
-        Return New Point(cell.X + 3, cell.Y + 3)
-    End Function
-
     <Fact>
     Public Sub CalFontSetsTheCalendarsFont()
         Using f As New Form1()

@@ -23,6 +23,10 @@ Public Class HolidayTests
             Click(f.Button24)
             Assert.Equal(6, f.lstResult.Items.Count)
             Assert.Equal(CStr(#5/6/2026#) & " ( 振替休日 ) True", LastResult(f))
+            f.AxTaskCal1.FColorSunday = Color.Lime
+            f.AxTaskCal1.CalFont = New Font("DejaVu Sans", 14, FontStyle.Bold)
+            Assert.True(CellShows(f, #5/6/2026#, Color.Lime))
+            Assert.False(CellShows(f, #5/7/2026#, Color.Lime))
         End Using
     End Sub
 

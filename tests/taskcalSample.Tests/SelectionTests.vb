@@ -9,24 +9,6 @@ Public Class SelectionTests
         Return f
     End Function
 
-    Private Shared Function Inside(f As Form1, day As Date) As Point
-        Dim cell As Rectangle = CallByName(Hosted(f), "CellBounds", CallType.Method, day)
-        Return New Point(cell.X + 2, cell.Y + 2)
-    End Function
-
-    ''' <summary>Whether the date's cell holds a pixel of the colour, e.g. of its text.</summary>
-    Private Shared Function CellShows(f As Form1, day As Date, colour As Color) As Boolean
-        Dim cell As Rectangle = CallByName(Hosted(f), "CellBounds", CallType.Method, day)
-        Using picture = Drawn(f)
-            For x = cell.Left + 2 To cell.Right - 3
-                For y = cell.Top + 2 To cell.Bottom - 3
-                    If picture.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
-                Next
-            Next
-        End Using
-        Return False
-    End Function
-
     <Fact>
     Public Sub PressingADateTurnsItOnAndOffWithItsEvents()
         Using f = MayForm()

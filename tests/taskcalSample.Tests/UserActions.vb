@@ -64,6 +64,12 @@ Friend Module UserActions
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {e})
     End Sub
 
+    ''' <summary>A point inside the cell of a date of the page on show.</summary>
+    Function Inside(form As Form1, day As Date) As Point
+        Dim cell As Rectangle = CallByName(Hosted(form), "CellBounds", CallType.Method, day)
+        Return New Point(cell.X + 2, cell.Y + 2)
+    End Function
+
     ''' <summary>What the hosted control draws.</summary>
     Function Drawn(form As Form1) As Bitmap
         Dim control = Hosted(form)
@@ -77,6 +83,19 @@ Friend Module UserActions
         Using picture = Drawn(form)
             Return picture.GetPixel(point.X, point.Y).ToArgb()
         End Using
+    End Function
+
+    ''' <summary>Whether the date's cell holds a pixel of the colour, e.g. of its text.</summary>
+    Function CellShows(form As Form1, day As Date, colour As Color) As Boolean
+        Dim cell As Rectangle = CallByName(Hosted(form), "CellBounds", CallType.Method, day)
+        Using picture = Drawn(form)
+            For x = cell.Left + 2 To cell.Right - 3
+                For y = cell.Top + 2 To cell.Bottom - 3
+                    If picture.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
+                Next
+            Next
+        End Using
+        Return False
     End Function
 
     ''' <summary>The last line of the result list.</summary>
