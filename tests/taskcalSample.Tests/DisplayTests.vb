@@ -82,13 +82,23 @@ Public Class DisplayTests
     <Fact>
     Public Sub CalFontSetsTheCalendarsFont()
         Using f As New Form1()
+            Dim combo = Hosted(f).Controls.OfType(Of ComboBox)().Single()
+            Dim barFont = combo.Font
+            Dim cell As Rectangle = CallByName(Hosted(f), "CellBounds", CallType.Method, New Date(Today.Year, Today.Month, 28))
+            Dim ink = Function()
+                          Using picture = Drawn(f)
+                              Return Enumerable.Range(cell.Left + 2, cell.Width - 4).Sum(Function(x) Enumerable.Range(cell.Top + 2, cell.Height - 4).
+                                  Count(Function(y) picture.GetPixel(x, y).ToArgb() <> f.AxTaskCal1.BColorCell.ToArgb()))
+                          End Using
+                      End Function
+            Dim inkBefore = ink()
             f.AxTaskCal1.CalFont = New Font("DejaVu Sans", 12, FontStyle.Italic)
             f.AxTaskCal1.CalFontBold = True
             Assert.Equal("DejaVu Sans", f.AxTaskCal1.CalFont.Name)
             Assert.Equal(12S, f.AxTaskCal1.CalFontSize)
-            Assert.True(Hosted(f).Font.Bold)
-            Assert.True(Hosted(f).Font.Italic)
-            Assert.Equal(12.0F, Hosted(f).Font.Size)
+            Assert.True(f.AxTaskCal1.CalFont.Bold And f.AxTaskCal1.CalFont.Italic)
+            Assert.True(ink() > inkBefore * 1.5, "the dates are drawn in the larger bold font")
+            Assert.Equal(barFont, combo.Font)
         End Using
     End Sub
 
