@@ -84,13 +84,7 @@ Public Class DisplayTests
         Using f As New Form1()
             Dim combo = Hosted(f).Controls.OfType(Of ComboBox)().Single()
             Dim barFont = combo.Font
-            Dim cell As Rectangle = CallByName(Hosted(f), "CellBounds", CallType.Method, New Date(Today.Year, Today.Month, 28))
-            Dim ink = Function()
-                          Using picture = Drawn(f)
-                              Return Enumerable.Range(cell.Left + 2, cell.Width - 4).Sum(Function(x) Enumerable.Range(cell.Top + 2, cell.Height - 4).
-                                  Count(Function(y) picture.GetPixel(x, y).ToArgb() <> f.AxTaskCal1.BColorCell.ToArgb()))
-                          End Using
-                      End Function
+            Dim ink = Function() CellPixelsWhere(f, New Date(Today.Year, Today.Month, 28), Function(argb) argb <> f.AxTaskCal1.BColorCell.ToArgb())
             Dim inkBefore = ink()
             f.AxTaskCal1.CalFont = New Font("DejaVu Sans", 12, FontStyle.Italic)
             f.AxTaskCal1.CalFontBold = True

@@ -87,15 +87,21 @@ Friend Module UserActions
 
     ''' <summary>Whether the date's cell holds a pixel of the colour, e.g. of its text.</summary>
     Function CellShows(form As Form1, day As Date, colour As Color) As Boolean
+        Return CellPixelsWhere(form, day, Function(argb) argb = colour.ToArgb()) > 0
+    End Function
+
+    ''' <summary>How many pixels inside the date's cell, within its border, have an ARGB colour that passes the test.</summary>
+    Function CellPixelsWhere(form As Form1, day As Date, test As Func(Of Integer, Boolean)) As Integer
         Dim cell As Rectangle = CallByName(Hosted(form), "CellBounds", CallType.Method, day)
+        Dim count = 0
         Using picture = Drawn(form)
             For x = cell.Left + 2 To cell.Right - 3
                 For y = cell.Top + 2 To cell.Bottom - 3
-                    If picture.GetPixel(x, y).ToArgb() = colour.ToArgb() Then Return True
+                    If test(picture.GetPixel(x, y).ToArgb()) Then count += 1
                 Next
             Next
         End Using
-        Return False
+        Return count
     End Function
 
     ''' <summary>The last line of the result list.</summary>
