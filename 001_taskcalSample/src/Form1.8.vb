@@ -142,9 +142,9 @@ Partial Public Class Form1
         Dim ReqDispTagLen As Object
         ReqDispTag = InputBox("日付Tag値の表示( 0-表示しない , 1-表示する)" & vbCrLf & _
                               "現在の値は ( " & AxTaskCal1.DispTag & " )です")
-        ' InputBox returns "" on Cancel as well as on empty input, so the control is left
-        ' unchanged.
-        If ReqDispTag = "" Then
+        ' InputBox returns "" on Cancel as well as on empty input, which IsNumeric rejects like
+        ' any other non-numeric text, so the control is left unchanged.
+        If Not IsNumeric(ReqDispTag) Then
             '入力されていない
             Exit Sub
         End If
@@ -152,7 +152,7 @@ Partial Public Class Form1
         If ReqDispTag = 1 Then
             '表示する
             ReqDispTagLen = InputBox("何文字表示しますか？")
-            If ReqDispTagLen = "" Then
+            If Not IsNumeric(ReqDispTagLen) Then
                 '入力されていない(1-表示する でも 何文字 を入力していない場合)
                 Exit Sub
             End If

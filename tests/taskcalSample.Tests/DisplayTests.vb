@@ -60,6 +60,11 @@ Public Class DisplayTests
             ClickAnswering(f.Button11, "1", "3")
             Assert.Equal(1S, f.AxTaskCal1.DispTag)
             Assert.Equal(3S, f.AxTaskCal1.DispTagLen)
+            ' Text that is no number, in either prompt, leaves both values as they were.
+            ClickAnswering(f.Button11, "abc")
+            ClickAnswering(f.Button11, "1", "abc")
+            Assert.Equal(1S, f.AxTaskCal1.DispTag)
+            Assert.Equal(3S, f.AxTaskCal1.DispTagLen)
         End Using
     End Sub
 
