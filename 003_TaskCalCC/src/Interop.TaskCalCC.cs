@@ -246,7 +246,7 @@ namespace TaskCalCC
 			{
 				// The count is taken before removal; the loop breaks right after RemoveAt, so the
 				// shifted indices are never read.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -263,8 +263,8 @@ namespace TaskCalCC
 						{
 							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
-							// After the last remove the list is null; a remove on an event that is
-							// not subscribed at that point would throw on Count.
+							// After the last remove the list is null, as before the first add; a
+							// remove then finds no sink and does nothing.
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
@@ -293,7 +293,7 @@ namespace TaskCalCC
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -333,7 +333,7 @@ namespace TaskCalCC
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -373,7 +373,7 @@ namespace TaskCalCC
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -413,7 +413,7 @@ namespace TaskCalCC
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -453,7 +453,7 @@ namespace TaskCalCC
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = 1 + index)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
@@ -483,11 +483,22 @@ namespace TaskCalCC
 			return;
 		}
 		/// <summary>
-		/// Dispose only suppresses finalization; it does not Unadvise the sinks or release the
-		/// connection point, so handlers must be removed to detach them.
+		/// Dispose unadvises every sink still attached and releases the connection point, as the
+		/// last remove does; a later add calls Init again.
 		/// </summary>
+		[MethodImpl(MethodImplOptions.Synchronized)]
 		public void Dispose()
 		{
+			if (this.m_ConnectionPoint != null)
+			{
+				foreach (__TaskCal_SinkHelper sinkHelper in this.m_aEventSinkHelpers)
+				{
+					this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+				}
+				global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+				this.m_ConnectionPoint = null;
+				this.m_aEventSinkHelpers = null;
+			}
 			GC.SuppressFinalize(this);
 			return;
 		}
