@@ -1,3 +1,5 @@
+Imports System
+Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
