@@ -121,9 +121,9 @@ namespace AxTaskCalCC {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FColorSunday", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
-                // GetOleColorFromColor produces an OLE color value. The cast to uint matches the
-                // interop property's type without changing the bits.
-                this.ocx.FColorSunday = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                // GetOleColorFromColor produces the OLE color value as the uint the interop
+                // property takes.
+                this.ocx.FColorSunday = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -141,7 +141,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FColorUserDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FColorUserDate = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.FColorUserDate = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -159,7 +159,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FColorSaturday", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FColorSaturday = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.FColorSaturday = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -177,7 +177,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BColorControl", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BColorControl = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.BColorControl = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -195,7 +195,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BColorYoubi", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BColorYoubi = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.BColorYoubi = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -213,7 +213,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BColorOnDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BColorOnDate = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.BColorOnDate = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -231,7 +231,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BColorCell", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BColorCell = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.BColorCell = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -249,7 +249,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FColorDisableDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FColorDisableDate = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.FColorDisableDate = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -267,7 +267,7 @@ namespace AxTaskCalCC {
                 if ((this.ocx == null)) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FColorWeekDay", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FColorWeekDay = ((uint)(System.Windows.Forms.AxHost.GetOleColorFromColor(value)));
+                this.ocx.FColorWeekDay = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
             }
         }
         
@@ -955,7 +955,6 @@ namespace AxTaskCalCC {
                     p_FilePath,
                     false,
                     System.Reflection.Missing.Value};
-            object[] varArgs = paramsArray;
             // GetMethod looks the method up by name only. If the interface ever gained a second
             // method named CalExport, this lookup would throw an AmbiguousMatchException instead
             // of choosing one.
@@ -963,7 +962,7 @@ namespace AxTaskCalCC {
             // Reflection is used here rather than a direct call so that Missing.Value can be
             // passed for the last argument, letting the control apply its own default for it. The
             // overwrite flag is always passed as false by this overload.
-            method.Invoke(this.ocx, varArgs);
+            method.Invoke(this.ocx, paramsArray);
         }
         
         /// <summary>
@@ -1092,12 +1091,11 @@ namespace AxTaskCalCC {
             object[] paramsArray = new object[] {
                     p_Date,
                     System.Reflection.Missing.Value};
-            object[] varArgs = paramsArray;
             System.Reflection.MethodInfo method = typeof(TaskCalCC.TaskCal___v0).GetMethod("AddOnDate");
             // Missing.Value in the second slot leaves the color argument unsupplied, so the
             // control applies its own default for that date. This is unlike the two-argument
             // overload, which always passes the caller's object.
-            method.Invoke(this.ocx, varArgs);
+            method.Invoke(this.ocx, paramsArray);
         }
         
         /// <summary>
@@ -1153,13 +1151,12 @@ namespace AxTaskCalCC {
                     p_ToMonth,
                     System.Reflection.Missing.Value,
                     System.Reflection.Missing.Value};
-            object[] varArgs = paramsArray;
             // The method is looked up by name alone, like CalExport and AddOnDate. A second
             // overload on the interface with the same name would make this lookup ambiguous.
             System.Reflection.MethodInfo method = typeof(TaskCalCC.TaskCal___v0).GetMethod("RestrictPage");
             // Both initial year and initial month are passed as Missing.Value, so the control
             // decides which page is shown first within the restricted range.
-            method.Invoke(this.ocx, varArgs);
+            method.Invoke(this.ocx, paramsArray);
         }
         
         /// <summary>
