@@ -100,9 +100,6 @@ namespace TaskCalCC
 		public virtual extern event __TaskCal_AfterOnDateEventHandler AfterOnDate;
 		public virtual extern event __TaskCal_BeforeOnDateEventHandler BeforeOnDate;
 	}
-}
-namespace TaskCalCC
-{
 	[ClassInterface(ClassInterfaceType.None)]
 	public sealed class __TaskCal_SinkHelper : __TaskCal
 	{
@@ -119,69 +116,57 @@ namespace TaskCalCC
 		/// <summary>
 		/// With no delegate attached the event is dropped without error.
 		/// </summary>
-		public void AfterCalMove(short arg1, short arg2, short arg3, short arg4, short arg5, short arg6)
+		public void AfterCalMove(short bfPage, short bfYear, short bfMonth, short afPage, short afYear, short afMonth)
 		{
 			if (m_AfterCalMoveDelegate != null)
 			{
-				m_AfterCalMoveDelegate(arg1, arg2, arg3, arg4, arg5, arg6);
-				return;
+				m_AfterCalMoveDelegate(bfPage, bfYear, bfMonth, afPage, afYear, afMonth);
 			}
-			return;
 		}
 		/// <summary>
 		/// cancel is passed by reference so the handler can set it to stop the page move; when no
 		/// delegate is attached it keeps the value the control passed in.
 		/// </summary>
-		public void BeforeCalMove(short arg1, short arg2, short arg3, short arg4, short arg5, short arg6, ref bool cancel)
+		public void BeforeCalMove(short bfPage, short bfYear, short bfMonth, short afPage, short afYear, short afMonth, ref bool cancel)
 		{
 			if (m_BeforeCalMoveDelegate != null)
 			{
-				m_BeforeCalMoveDelegate(arg1, arg2, arg3, arg4, arg5, arg6, ref cancel);
-				return;
+				m_BeforeCalMoveDelegate(bfPage, bfYear, bfMonth, afPage, afYear, afMonth, ref cancel);
 			}
-			return;
 		}
-		public void AfterOffDate(DateTime date, object arg2, bool arg3, object arg4, bool arg5, object arg6, bool arg7, short arg8, string arg9)
+		public void AfterOffDate(DateTime offDate, object dateTag, bool blnUserDate, object userDateTag, bool blnHolyDay, object holyDayTag, bool blnFurikae, short intRokuyou, string rokuyouName)
 		{
 			if (m_AfterOffDateDelegate != null)
 			{
-				m_AfterOffDateDelegate(date, arg2, arg3, arg4, arg5, arg6, arg7, arg8, arg9);
-				return;
+				m_AfterOffDateDelegate(offDate, dateTag, blnUserDate, userDateTag, blnHolyDay, holyDayTag, blnFurikae, intRokuyou, rokuyouName);
 			}
-			return;
 		}
 		/// <summary>
 		/// As with BeforeCalMove, cancel is left unchanged if nobody handles the event.
 		/// </summary>
-		public void BeforeOffDate(DateTime date, object arg2, bool arg3, object arg4, bool arg5, object arg6, bool arg7, short arg8, string arg9, ref bool cancel)
+		public void BeforeOffDate(DateTime offDate, object dateTag, bool blnUserDate, object userDateTag, bool blnHolyDay, object holyDayTag, bool blnFurikae, short intRokuyou, string rokuyouName, ref bool cancel)
 		{
 			if (m_BeforeOffDateDelegate != null)
 			{
-				m_BeforeOffDateDelegate(date, arg2, arg3, arg4, arg5, arg6, arg7, arg8, arg9, ref cancel);
-				return;
+				m_BeforeOffDateDelegate(offDate, dateTag, blnUserDate, userDateTag, blnHolyDay, holyDayTag, blnFurikae, intRokuyou, rokuyouName, ref cancel);
 			}
-			return;
 		}
 		/// <summary>
-		/// status is by reference, so the handler's value goes back to the control.
+		/// dBColor is by reference, so the handler's value goes back to the control.
 		/// </summary>
-		public void AfterOnDate(DateTime date, object arg2, bool arg3, object arg4, bool arg5, object arg6, bool arg7, short arg8, string arg9, ref int status)
+		public void AfterOnDate(DateTime onDate, object dateTag, bool blnUserDate, object userDateTag, bool blnHolyDay, object holyDayTag, bool blnFurikae, short intRokuyou, string rokuyouName, ref int dBColor)
 		{
 			if (m_AfterOnDateDelegate != null)
 			{
-				m_AfterOnDateDelegate(date, arg2, arg3, arg4, arg5, arg6, arg7, arg8, arg9, ref status);
-				return;
+				m_AfterOnDateDelegate(onDate, dateTag, blnUserDate, userDateTag, blnHolyDay, holyDayTag, blnFurikae, intRokuyou, rokuyouName, ref dBColor);
 			}
-			return;
 		}
-		public void BeforeOnDate(DateTime date, object arg2, bool arg3, object arg4, bool arg5, object arg6, bool arg7, short arg8, string arg9, ref bool cancel)
+		public void BeforeOnDate(DateTime onDate, object dateTag, bool blnUserDate, object userDateTag, bool blnHolyDay, object holyDayTag, bool blnFurikae, short intRokuyou, string rokuyouName, ref bool cancel)
 		{
 			if (m_BeforeOnDateDelegate != null)
 			{
-				m_BeforeOnDateDelegate(date, arg2, arg3, arg4, arg5, arg6, arg7, arg8, arg9, ref cancel);
-				return;
+				m_BeforeOnDateDelegate(onDate, dateTag, blnUserDate, userDateTag, blnHolyDay, holyDayTag, blnFurikae, intRokuyou, rokuyouName, ref cancel);
 			}
-			return;
 		}
 		internal __TaskCal_SinkHelper()
 		{
@@ -192,12 +177,8 @@ namespace TaskCalCC
 			this.m_BeforeOffDateDelegate = null;
 			this.m_AfterOnDateDelegate = null;
 			this.m_BeforeOnDateDelegate = null;
-			return;
 		}
 	}
-}
-namespace TaskCalCC
-{
 	internal sealed class __TaskCal_EventProvider : __TaskCal_Event, IDisposable
 	{
 		private UCOMIConnectionPointContainer m_ConnectionPointContainer;
@@ -209,14 +190,10 @@ namespace TaskCalCC
 		/// </summary>
 		private void Init()
 		{
-			UCOMIConnectionPoint connectionPoint = null;
-			// The connection point is looked up by the event interface IID; the byte array is the
-			// Guid in its in-memory field order, so changing it breaks every subscription.
-			Guid interfaceId = new Guid(new byte[] { 236, 54, 13, 249, 184, 22, 134, 65, 160, 120, 33, 219, 31, 69, 213, 68 });
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref interfaceId, out connectionPoint);
-			this.m_ConnectionPoint = connectionPoint;
+			// The connection point is looked up by the IID of the event interface __TaskCal.
+			Guid interfaceId = typeof(__TaskCal).GUID;
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref interfaceId, out this.m_ConnectionPoint);
 			this.m_aEventSinkHelpers = new ArrayList();
-			return;
 		}
 		public event __TaskCal_AfterCalMoveEventHandler AfterCalMove
 		{
@@ -232,14 +209,11 @@ namespace TaskCalCC
 				// Each subscription gets its own sink and its own Advise cookie, so N handlers
 				// across all six events mean N advised sinks on one connection point.
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
 				// The delegate is set after Advise, so an event fired in between reaches a sink
 				// whose delegate is still null and is ignored.
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_AfterCalMoveDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
@@ -247,7 +221,7 @@ namespace TaskCalCC
 				// The count is taken before removal; the loop breaks right after RemoveAt, so the
 				// shifted indices are never read.
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					// Only the first sink holding an equal delegate is removed, so a handler added
@@ -261,7 +235,7 @@ namespace TaskCalCC
 						// again.
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							// After the last remove the list is null, as before the first add; a
 							// remove then finds no sink and does nothing.
@@ -270,7 +244,6 @@ namespace TaskCalCC
 						break;
 					}
 				}
-				return;
 			}
 		}
 		public event __TaskCal_BeforeCalMoveEventHandler BeforeCalMove
@@ -283,18 +256,15 @@ namespace TaskCalCC
 					this.Init();
 				}
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_BeforeCalMoveDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					if (sinkHelper.m_BeforeCalMoveDelegate != null && sinkHelper.m_BeforeCalMoveDelegate.Equals(value))
@@ -303,14 +273,13 @@ namespace TaskCalCC
 						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
 					}
 				}
-				return;
 			}
 		}
 		public event __TaskCal_AfterOffDateEventHandler AfterOffDate
@@ -323,18 +292,15 @@ namespace TaskCalCC
 					this.Init();
 				}
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_AfterOffDateDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					if (sinkHelper.m_AfterOffDateDelegate != null && sinkHelper.m_AfterOffDateDelegate.Equals(value))
@@ -343,14 +309,13 @@ namespace TaskCalCC
 						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
 					}
 				}
-				return;
 			}
 		}
 		public event __TaskCal_BeforeOffDateEventHandler BeforeOffDate
@@ -363,18 +328,15 @@ namespace TaskCalCC
 					this.Init();
 				}
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_BeforeOffDateDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					if (sinkHelper.m_BeforeOffDateDelegate != null && sinkHelper.m_BeforeOffDateDelegate.Equals(value))
@@ -383,14 +345,13 @@ namespace TaskCalCC
 						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
 					}
 				}
-				return;
 			}
 		}
 		public event __TaskCal_AfterOnDateEventHandler AfterOnDate
@@ -403,18 +364,15 @@ namespace TaskCalCC
 					this.Init();
 				}
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_AfterOnDateDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					if (sinkHelper.m_AfterOnDateDelegate != null && sinkHelper.m_AfterOnDateDelegate.Equals(value))
@@ -423,14 +381,13 @@ namespace TaskCalCC
 						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
 					}
 				}
-				return;
 			}
 		}
 		public event __TaskCal_BeforeOnDateEventHandler BeforeOnDate
@@ -443,18 +400,15 @@ namespace TaskCalCC
 					this.Init();
 				}
 				__TaskCal_SinkHelper sinkHelper = new __TaskCal_SinkHelper();
-				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
-				sinkHelper.m_dwCookie = dwCookie;
+				this.m_ConnectionPoint.Advise(sinkHelper, out sinkHelper.m_dwCookie);
 				sinkHelper.m_BeforeOnDateDelegate = value;
 				this.m_aEventSinkHelpers.Add(sinkHelper);
-				return;
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
 				int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-				for (int index = 0; index < count; index = 1 + index)
+				for (int index = 0; index < count; index++)
 				{
 					__TaskCal_SinkHelper sinkHelper = (__TaskCal_SinkHelper)this.m_aEventSinkHelpers[index];
 					if (sinkHelper.m_BeforeOnDateDelegate != null && sinkHelper.m_BeforeOnDateDelegate.Equals(value))
@@ -463,14 +417,13 @@ namespace TaskCalCC
 						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 						if (1 >= count)
 						{
-							global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
 							this.m_ConnectionPoint = null;
 							this.m_aEventSinkHelpers = null;
 						}
 						break;
 					}
 				}
-				return;
 			}
 		}
 		/// <summary>
@@ -480,7 +433,6 @@ namespace TaskCalCC
 		public __TaskCal_EventProvider(object connectionPointContainer)
 		{
 			this.m_ConnectionPointContainer = (UCOMIConnectionPointContainer)connectionPointContainer;
-			return;
 		}
 		/// <summary>
 		/// Dispose unadvises every sink still attached and releases the connection point, as the
@@ -495,12 +447,11 @@ namespace TaskCalCC
 				{
 					this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 				}
-				global::System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+				Marshal.ReleaseComObject(this.m_ConnectionPoint);
 				this.m_ConnectionPoint = null;
 				this.m_aEventSinkHelpers = null;
 			}
 			GC.SuppressFinalize(this);
-			return;
 		}
 	}
 }
