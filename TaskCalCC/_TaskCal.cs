@@ -8,7 +8,7 @@ namespace TaskCalCC
     /// Dual interface imported from the type library, so member order must match the native vtable
     /// exactly.
     /// </summary>
-    [TypeLibType(4304)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     [Guid("35221D81-098E-44FB-89B0-F103B16C360C")]
     [ComImport]
     public interface _TaskCal

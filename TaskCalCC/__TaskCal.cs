@@ -9,7 +9,7 @@ namespace TaskCalCC
     /// </summary>
     [Guid("F90D36EC-16B8-4186-A078-21DB1F45D544")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType(4112)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
     [ComImport]
     public interface __TaskCal
     {

@@ -6,7 +6,7 @@ namespace TaskCalCC
     /// The .NET events of the __TaskCal source interface; __TaskCal_EventProvider connects them.
     /// </summary>
     [ComEventInterface(typeof(__TaskCal), typeof(__TaskCal_EventProvider))]
-    [TypeLibType(16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public interface __TaskCal_Event
     {
