@@ -484,12 +484,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
-        Dim gblnFlag As Boolean
+        Dim blnFlag As Boolean
         Dim iDate As Object
-        Dim bbb As Boolean
+        Dim retVal As Boolean
 
-        ' gblnFlag is set to True here and never changed.
-        gblnFlag = True
+        ' blnFlag is set to True here and never changed.
+        blnFlag = True
 
         iDate = InputBox("無効状態を確認する日付を入力してください(Ex 2008/1/1)", "DisableExists")
 
@@ -499,7 +499,7 @@ Partial Public Class Form1
             lstResult.Items.Clear()
             lstResult.Items.Add("-------------- DisableExistsﾌﾟﾛﾊﾟﾃｨ --------------")
             Try
-                bbb = AxTaskCal1.get_DisableExists(iDate)
+                retVal = AxTaskCal1.get_DisableExists(iDate)
             Catch ex As Exception
                 If (AxTaskCal1.CalError.Num <> 0) Then
                     MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -509,11 +509,11 @@ Partial Public Class Form1
                 Exit Sub
             End Try
 
-            If bbb = False Then
+            If retVal = False Then
                 lstResult.Items.Add("'" & iDate & "' は無効状態ではありません。")
             Else
-                ' gblnFlag is always True at this point, so this branch runs whenever bbb is True.
-                If bbb = gblnFlag Then
+                ' blnFlag is always True at this point, so this branch runs whenever retVal is True.
+                If retVal = blnFlag Then
                     lstResult.Items.Add("'" & iDate & "' は無効状態です。")
                 End If
             End If

@@ -3,9 +3,6 @@ Option Explicit On
 
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
-	#Region "Windows フォーム デザイナで生成されたコード "
-	
-#End Region 
 	
 	Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
 		
@@ -130,7 +127,6 @@ Partial Public Class Form1
 	''' </summary>
 	Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
 		
-		Dim vntDate As Date
 		
 		
 		If IsDate(txtDate.Text) = False Then
@@ -289,7 +285,6 @@ Partial Public Class Form1
 	
 	Private Sub AxTaskCal1_AfterOnDate(ByVal sender As System.Object, ByVal e As AxTaskCalCC.__TaskCal_AfterOnDateEvent) Handles AxTaskCal1.AfterOnDate
 		
-		Dim vntDayOfWeek As DayOfWeek '曜日
 		
 	End Sub
 	

@@ -5,11 +5,6 @@ Imports TaskCalCC
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
-#Region "Windows フォーム デザイナで生成されたコード "
-
-
-#End Region
-
 	Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
 		Dim nDisableDaysCount As Short
 		' The list is cleared first so it shows only this property's result.
@@ -82,13 +77,13 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-		Dim ret1 As Object
-		ret1 = InputBox("選択状態にする日付を入力してください(Ex 2008/1/1)AddOnDate")
+		Dim iDate As Object
+		iDate = InputBox("選択状態にする日付を入力してください(Ex 2008/1/1)AddOnDate")
 		' IsDate and CDate both parse using the current culture. Input that passes this check
 		' therefore converts without error.
-		If IsDate(ret1) Then
+		If IsDate(iDate) Then
 			Try
-				AxTaskCal1.AddOnDate(CDate(ret1))
+				AxTaskCal1.AddOnDate(CDate(iDate))
 			Catch ex As Exception
 				' The control's own error code is preferred over the exception text, and a zero
 				' Num falls back to ex.Message. Exit Sub keeps the success message from showing
@@ -101,19 +96,19 @@ Partial Public Class Form1
 				Exit Sub
 			End Try
 			' The date is echoed back exactly as typed, not in the form the control stored.
-			MsgBox("'" & ret1 & "' を選択日付として登録しました。")
+			MsgBox("'" & iDate & "' を選択日付として登録しました。")
 		Else
 			MsgBox("日付'yyyy/mm/dd'を入力してください。")
 		End If
 	End Sub
 
 	Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
-		Dim ret1 As Object
-		ret1 = InputBox("選択状態にする日付を入力してください(Ex 2008/1/1)AddOnDate")
-		If IsDate(ret1) Then
+		Dim iDate As Object
+		iDate = InputBox("選択状態にする日付を入力してください(Ex 2008/1/1)AddOnDate")
+		If IsDate(iDate) Then
 			Try
 				' This is the same as Button42 except for the second argument passed to AddOnDate.
-				AxTaskCal1.AddOnDate(CDate(ret1), &HFF00)
+				AxTaskCal1.AddOnDate(CDate(iDate), &HFF00)
 			Catch ex As Exception
 				If AxTaskCal1.CalError.Num <> 0 Then
 					MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -122,7 +117,7 @@ Partial Public Class Form1
 				End If
 				Exit Sub
 			End Try
-			MsgBox("'" & ret1 & "' を選択日付として登録しました。")
+			MsgBox("'" & iDate & "' を選択日付として登録しました。")
 		Else
 			MsgBox("日付'yyyy/mm/dd'を入力してください。")
 		End If
@@ -130,17 +125,17 @@ Partial Public Class Form1
 
 	Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
 
-		Dim ret2 As Object
-		Dim ret3 As Boolean = True
+		Dim iDate As Object
+		Dim blnFlag As Boolean = True
 		Dim retVal As Boolean
 		Dim ex As Exception
-		ret2 = InputBox("選択状態を確認する日付を入力してください(Ex 2008/1/1)", "OnExists")
-		If IsDate(ret2) Then
+		iDate = InputBox("選択状態を確認する日付を入力してください(Ex 2008/1/1)", "OnExists")
+		If IsDate(iDate) Then
 			lstResult.Items.Clear()
 			lstResult.Items.Add("-------------- OnExistsﾌﾟﾛﾊﾟﾃｨ --------------")
 			Try
 				' Catch ex reuses the local declared above instead of declaring a new one.
-				retVal = AxTaskCal1.get_OnExists(CDate(ret2))
+				retVal = AxTaskCal1.get_OnExists(CDate(iDate))
 			Catch ex
 				If AxTaskCal1.CalError.Num <> 0 Then
 					MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -150,9 +145,9 @@ Partial Public Class Form1
 				Exit Sub
 			End Try
 			If retVal = False Then
-				lstResult.Items.Add("'" & ret2 & "' は選択状態ではありません。")
-			ElseIf retVal = ret3 Then
-				lstResult.Items.Add("'" & ret2 & "' は選択状態です。")
+				lstResult.Items.Add("'" & iDate & "' は選択状態ではありません。")
+			ElseIf retVal = blnFlag Then
+				lstResult.Items.Add("'" & iDate & "' は選択状態です。")
 			End If
 		Else
 			MsgBox("日付'yyyy/mm/dd'を入力してください。")
@@ -161,11 +156,11 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
-		Dim ret4 As Object
-		ret4 = InputBox("選択状態を解除する日付を入力してください(Ex 2008/1/1)", "RemoveOnDate")
-		If IsDate(ret4) Then
+		Dim iDate As Object
+		iDate = InputBox("選択状態を解除する日付を入力してください(Ex 2008/1/1)", "RemoveOnDate")
+		If IsDate(iDate) Then
 			Try
-				AxTaskCal1.RemoveOnDate(CDate(ret4))
+				AxTaskCal1.RemoveOnDate(CDate(iDate))
 			Catch ex As Exception
 				If AxTaskCal1.CalError.Num <> 0 Then
 					MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -174,7 +169,7 @@ Partial Public Class Form1
 				End If
 				Exit Sub
 			End Try
-			MsgBox("'" & ret4 & "' の選択状態を解除しました。")
+			MsgBox("'" & iDate & "' の選択状態を解除しました。")
 		Else
 			MsgBox("日付'yyyy/mm/dd'を入力してください。")
 		End If
@@ -186,14 +181,14 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
-		Dim ret5 As Object
-		ret5 = InputBox("並び替え順を入力してください('Entry' - 入力順 , 'Asc' - 昇順 , 'Desc' - 降順)", "SortOnDays")
+		Dim vntOrder As Object
+		vntOrder = InputBox("並び替え順を入力してください('Entry' - 入力順 , 'Asc' - 昇順 , 'Desc' - 降順)", "SortOnDays")
 		' InputBox returns "" both on Cancel and on empty input, so either case shows the prompt
 		' again as a message instead of calling SortOnDays. Any other text is passed to the
 		' control unchanged.
-		If ret5 <> "" Then
+		If vntOrder <> "" Then
 			Try
-				AxTaskCal1.SortOnDays(CStr(ret5))
+				AxTaskCal1.SortOnDays(CStr(vntOrder))
 			Catch ex As Exception
 				If AxTaskCal1.CalError.Num <> 0 Then
 					MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
@@ -202,7 +197,7 @@ Partial Public Class Form1
 				End If
 				Exit Sub
 			End Try
-			MsgBox("'" & ret5 & "' で並び替えを行いました。" & vbNewLine & "OnDaysﾌﾟﾛﾊﾟﾃｨの値で結果を確認してくだい。")
+			MsgBox("'" & vntOrder & "' で並び替えを行いました。" & vbNewLine & "OnDaysﾌﾟﾛﾊﾟﾃｨの値で結果を確認してくだい。")
 		Else
 			MsgBox("並び替え順を入力してください('Entry' - 入力順 , 'Asc' - 昇順 , 'Desc' - 降順)")
 		End If
@@ -264,12 +259,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TabPage7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab07.Click
+    Private Sub Tab07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab07.Click
 
     End Sub
 
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
-        Dim ret8 As Object
+        Dim vntpage As Object
         Dim nPage As Short
         Dim nCount As Short
         Dim mLastDate As Date
@@ -278,11 +273,11 @@ Partial Public Class Form1
         Dim isUru As Boolean
         Dim ex As Exception
         Dim nYear, nMonth As Short
-        ret8 = InputBox("ﾍﾟｰｼﾞ数を入力してください。", "PageInfo")
+        vntpage = InputBox("ﾍﾟｰｼﾞ数を入力してください。", "PageInfo")
         ' IsNumeric accepts decimals, and CShort rounds them to the nearest even value: "2.5"
         ' becomes page 2 and "3.5" becomes page 4. Values outside -32768..32767 pass this check
         ' but throw an OverflowException at CShort.
-        If IsNumeric(ret8) Then
+        If IsNumeric(vntpage) Then
             lstResult.Items.Clear()
             lstResult.Items.Add("--- PageInfoﾌﾟﾛﾊﾟﾃｨ ---")
             lstResult.Items.Add("")
@@ -290,14 +285,14 @@ Partial Public Class Form1
                 ' Each of these eight lines reads PageInfo again with the same page number, so the
                 ' control is queried once per field. The CShort conversion is inside the Try, so
                 ' an out-of-range number ends up in the Catch.
-                nPage = AxTaskCal1.get_PageInfo(CShort(ret8)).Page
-                nYear = AxTaskCal1.get_PageInfo(CShort(ret8)).Year
-                nMonth = AxTaskCal1.get_PageInfo(CShort(ret8)).Month
-                mLastDate = AxTaskCal1.get_PageInfo(CShort(ret8)).MLastDate
-                nCount = AxTaskCal1.get_PageInfo(CShort(ret8)).DateCount
-                bFirst = AxTaskCal1.get_PageInfo(CShort(ret8)).FirstPage
-                bLast = AxTaskCal1.get_PageInfo(CShort(ret8)).LastPage
-                isUru = AxTaskCal1.get_PageInfo(CShort(ret8)).UruDoshi
+                nPage = AxTaskCal1.get_PageInfo(CShort(vntpage)).Page
+                nYear = AxTaskCal1.get_PageInfo(CShort(vntpage)).Year
+                nMonth = AxTaskCal1.get_PageInfo(CShort(vntpage)).Month
+                mLastDate = AxTaskCal1.get_PageInfo(CShort(vntpage)).MLastDate
+                nCount = AxTaskCal1.get_PageInfo(CShort(vntpage)).DateCount
+                bFirst = AxTaskCal1.get_PageInfo(CShort(vntpage)).FirstPage
+                bLast = AxTaskCal1.get_PageInfo(CShort(vntpage)).LastPage
+                isUru = AxTaskCal1.get_PageInfo(CShort(vntpage)).UruDoshi
             Catch ex
                 If AxTaskCal1.CalError.Num <> 0 Then
                     MsgBox("(" & AxTaskCal1.CalError.Num & ")" & AxTaskCal1.CalError.Description)
